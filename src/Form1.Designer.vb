@@ -241,7 +241,7 @@ Partial Class Form1
         '
         Me.TrackBar2.Location = New System.Drawing.Point(425, 164)
         Me.TrackBar2.Maximum = 101
-        Me.TrackBar2.Minimum = 1
+        Me.TrackBar2.Minimum = 0
         Me.TrackBar2.Name = "TrackBar2"
         Me.TrackBar2.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.TrackBar2.Size = New System.Drawing.Size(45, 221)

@@ -146,7 +146,7 @@ Public Class Form1
 
             xRng.value = nro + datos.Count
         Catch ex As Exception
-
+            MsgBox("No se pudo guardar en Excel. Motivo: " & ex.Message)
         End Try
 
 
@@ -314,6 +314,8 @@ Public Class Form1
         datosSetPoint.Add(52)
         datosSetPoint.Add(52)
         datosSetPoint.Add(52)
+        ' One set point for each of the 72 levels above.
+        datosSetPoint.AddRange(Enumerable.Repeat(52, 24))
 
 
         Dim ancho = (datos.Count - 1) * x_zoom
@@ -440,6 +442,8 @@ Public Class Form1
 
         End Try
 
+        font.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll

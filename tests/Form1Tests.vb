@@ -69,7 +69,7 @@ Public Class Form1Tests
         Assert.True(form.Label1.Visible)
 
         Using controller As New FileStream(Environment.GetEnvironmentVariable("CONTROLLER_END"), FileMode.Open, FileAccess.Write)
-            controller.Write({AscW("x"c), AscW("$"c), 35, 50, AscW("z"c), AscW("$"c), 20, 60}, 0, 8)
+            controller.Write({AscW("x"c), AscW("$"c), 35, 50, AscW("z"c), AscW("$"c), 20, 0}, 0, 8)
         End Using
         Dim deadline As Date = Date.Now.AddSeconds(5)
         While form.datos.Count < 2 AndAlso Date.Now < deadline
@@ -77,10 +77,10 @@ Public Class Form1Tests
         End While
 
         Assert.Equal({35, 20}, form.datos)
-        Assert.Equal({50, 60}, form.datosSetPoint)
+        Assert.Equal({50, 0}, form.datosSetPoint)
         Assert.Equal("20", form.txt_nivel.Text)
-        Assert.Equal("60", form.txt_point.Text)
-        Assert.Equal(60, form.TrackBar2.Value)
+        Assert.Equal("0", form.txt_point.Text)
+        Assert.Equal(0, form.TrackBar2.Value)
         Assert.Equal(10, form.PBoxNivelTanque2.Height)
         Assert.Equal(115, form.PBoxNivelTanque2.Top)
 
