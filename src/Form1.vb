@@ -341,25 +341,23 @@ Public Class Form1
 
         Dim max As Integer
         Dim min As Integer
-        'valor temporal para obtener el valor maximo
-        max = &H10000 ' 65536 valor max de la grafica en formato no escalado
-        min = 0 'valor min de la grafica
+        'valor temporal para obtener el valor minimo
+        min = &H10000 ' 65536 valor max de la grafica en formato no escalado
+        max = 0 'valor min de la grafica
 
         'obtenemos los maximos y minimos
 
         Do While i.MoveNext
-            If (i.Current > min) Then
-                min = i.Current
-            End If
-            ' After this loop min holds the largest reading and max the smallest, because each
-            ' variable keeps the opposite comparison.
-            If (i.Current < max) Then
+            If (i.Current > max) Then
                 max = i.Current
+            End If
+            If (i.Current < min) Then
+                min = i.Current
             End If
         Loop
 
 
-        Dim desplazamiento = min - max
+        Dim desplazamiento = max - min
         Dim escalay = 3.0
 
 
@@ -402,9 +400,9 @@ Public Class Form1
             y += 100
         Next
 
-        ' Resetting max to 0 makes both curves plot the raw values with no offset from the scan
+        ' Resetting min to 0 makes both curves plot the raw values with no offset from the scan
         ' above.
-        max = 0
+        min = 0
 
         y1 = 20
         x = 20
@@ -416,7 +414,7 @@ Public Class Form1
                 ' Worked example with the default zoom (y_zoom = 4, factor 1): level 0 plots at y
                 ' = 320, level 50 at (300 - 150) + 20 = 170, level 100 at 20. Larger values rise
                 ' above the top line.
-                g.DrawLine(Pens.Brown, x + x1, (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datos.Item(n) - max) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, (System.Convert.ToInt32((300 - System.Convert.ToInt32((datos.Item(n + 1) - max) * escalay)) * (y_zoom / 4.0))) + y1)
+                g.DrawLine(Pens.Brown, x + x1, (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datos.Item(n) - min) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, (System.Convert.ToInt32((300 - System.Convert.ToInt32((datos.Item(n + 1) - min) * escalay)) * (y_zoom / 4.0))) + y1)
                 x += x_zoom
             Next
         Catch ex As Exception
@@ -432,9 +430,9 @@ Public Class Form1
             ' datosSetPoint lacks.
             For n As Integer = 0 To datos.Count - 2
 
-                g.DrawLine(Pens.Red, x + x1, (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datosSetPoint.Item(n) - max) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, (System.Convert.ToInt32((300 - System.Convert.ToInt32((datosSetPoint.Item(n + 1) - max) * escalay)) * (y_zoom / 4.0))) + y1)
+                g.DrawLine(Pens.Red, x + x1, (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datosSetPoint.Item(n) - min) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, (System.Convert.ToInt32((300 - System.Convert.ToInt32((datosSetPoint.Item(n + 1) - min) * escalay)) * (y_zoom / 4.0))) + y1)
                 ' The second line, 1 px lower, makes the set-point curve 2 px thick.
-                g.DrawLine(Pens.Red, x + x1, 1 + (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datosSetPoint.Item(n) - max) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, 1 + System.Convert.ToInt32(((300 - System.Convert.ToInt32((datosSetPoint.Item(n + 1) - max) * escalay)) * (y_zoom / 4.0))) + y1)
+                g.DrawLine(Pens.Red, x + x1, 1 + (System.Convert.ToInt32((((300 - System.Convert.ToInt32((datosSetPoint.Item(n) - min) * escalay)) * (y_zoom / 4.0))) + y1)), x + x_zoom + x1, 1 + System.Convert.ToInt32(((300 - System.Convert.ToInt32((datosSetPoint.Item(n + 1) - min) * escalay)) * (y_zoom / 4.0))) + y1)
 
                 x += x_zoom
             Next
