@@ -47,13 +47,9 @@ Public Class Form1
         'Este evento se repite cada cierta ms dependiendo de como se ha programado en la propiedad "Interval"
 
         Dim Dato As Integer
-        Dim line As String
-        Dim valor As Double
 
         Try
             If (PuertoSerial.BytesToRead > 2) Then
-
-                line = ""
 
                 ' Each frame is a '$' followed by a level byte and then a set-point byte, so at
                 ' least 3 bytes must be waiting. Characters other than '$' are read and dropped
@@ -64,27 +60,23 @@ Public Class Form1
                         If (Chr(PuertoSerial.ReadChar()) = "$") Then
                             'get the two messages, tank level and set point
                             Dato = PuertoSerial.ReadByte
-                            valor = Dato
-                            datos.Add(CInt(valor)) ' agrego ahora
+                            datos.Add(Dato) ' agrego ahora
                             'modificamos la altura del tanque mediante este procedimiento
 
-                            ModificarNivel(CInt(valor))
+                            ModificarNivel(Dato)
 
                             'agrego los datos al textbox
-                            txt_nivel.Text = Convert.ToString(valor)
+                            txt_nivel.Text = Convert.ToString(Dato)
 
                             'get the set point message 
                             Dato = PuertoSerial.ReadByte
-                            valor = Dato
-                            datosSetPoint.Add(CInt(valor))
+                            datosSetPoint.Add(Dato)
                             'agrego los datos al componente trackbar
-                            TrackBar2.Value = CInt(valor)
+                            TrackBar2.Value = Dato
                             'agrego los datos al textbox
-                            txt_point.Text = Convert.ToString(valor)
+                            txt_point.Text = Convert.ToString(Dato)
 
 
-                            'ancho total de la grafica segun el numero de puntos y el zoom
-                            Dim ancho = datos.Count * x_zoom
                             'pongo el valor Left para poder simular el scroll
                             Button5.Left += x_zoom 'Aca es donde mi controlador desplaza
                             'llevamos el scroll horizontal al final de la grafica
@@ -357,18 +349,15 @@ Public Class Form1
         Loop
 
 
-        Dim desplazamiento = max - min
         Dim escalay = 3.0
 
 
         Dim g As Graphics = grafico.CreateGraphics()
         g.Clear(Color.White)
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-        Dim llave As Point
         ' AutoScrollPosition.X is zero or negative, so adding it shifts every line left by the
         ' scrolled distance.
-        llave = grafico.AutoScrollPosition
-        Dim x1 As Integer = llave.X
+        Dim x1 As Integer = grafico.AutoScrollPosition.X
 
         If x1 > 0 Then
             'calculando el valor 
