@@ -313,7 +313,7 @@ Public Class Form1
         Dim ancho = (datos.Count - 1) * x_zoom
         ' Button5 is only ever moved right here, never left.
         If (ancho + x) > Button5.Left Then
-            Button5.Left += (ancho + x - Button5.Left)
+            Button5.Left = ancho + x
         End If
         grafico.Invalidate()
     End Sub
@@ -439,7 +439,7 @@ Public Class Form1
         Dim ancho = (datos.Count) * x_zoom
         ' This places Button5 exactly at count * x_zoom, so the scroll width follows the new zoom
         ' in both directions.
-        Button5.Left += (ancho - Button5.Left)
+        Button5.Left = ancho
         grafico.Invalidate()
 
     End Sub
