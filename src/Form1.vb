@@ -367,8 +367,6 @@ Public Class Form1
 
         Dim y1 As Integer = 0
 
-        Dim font As New Font(FontFamily.GenericSerif, 12)
-
         Dim x_scala As Integer
         ' One vertical grid line is drawn for every 10 px of Button5.Left, spaced 100 px apart
         ' from x = 20.
@@ -429,7 +427,6 @@ Public Class Form1
 
         End Try
 
-        font.Dispose()
         g.Dispose()
     End Sub
 
